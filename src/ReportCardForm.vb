@@ -109,9 +109,6 @@ Partial Public Class ReportCardForm
     ''' </summary>
     Private ProjectStatusDate As Date
 
-    'These declarations are supposed to facilitate screen to image (bitmap) and printing of the report card
-    Private Declare Function BitBlt Lib "gdi32.dll" (ByVal hdcDest As IntPtr, ByVal nXDest As Integer, ByVal nYDest As Integer, ByVal nWidth As Integer, ByVal nHeight As Integer, ByVal hdcSrc As IntPtr, ByVal nXSrc As Integer, ByVal nYSrc As Integer, ByVal dwRop As Integer) As Long
-
     ''' <summary>
     ''' InitializeComponent creates every control declared above. Until it runs, all of those fields
     ''' are Nothing, so any setup that touches a control must come after this call.

@@ -182,6 +182,19 @@ Partial Public NotInheritable Class ThisAddIn
         commandBar = Application.CommandBars(barName)
 
     End Sub
+
+    ''' <summary>
+    ''' Adds a button captioned with the bar name to the bar that addToolBar left in commandBar,
+    ''' hands its Click to Button1Click and shows the bar.
+    ''' </summary>
+    Private Sub addButton(ByVal barName As String)
+
+        firstButton = commandBar.Controls.Add(MsoControlType.msoControlButton)
+        firstButton.Caption = barName
+        AddHandler firstButton.Click, AddressOf Button1Click
+        commandBar.Visible = True
+
+    End Sub
     
     ''' <summary>
     ''' Each click creates a new modeless form. Show returns at once, and several report cards can
