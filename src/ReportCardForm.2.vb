@@ -9,7 +9,11 @@ Partial Public Class ReportCardForm
     ''' </summary>
     Private Sub ReportCardForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         proj = Globals.ThisAddIn.Application.ActiveProject
-        ValidateEnterpriseFields()
+        ' Answering No to the missing-fields question ends the report card without grading.
+        If Not ValidateEnterpriseFields() Then
+            Close()
+            Return
+        End If
         ' A status date that is not a date leaves ProjectStatusDate as Today, and the label is
         ' coloured so the user can see the fallback.
         If Not IsDate(proj.StatusDate) Then
