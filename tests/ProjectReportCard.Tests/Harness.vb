@@ -46,24 +46,56 @@ Public Class Plan
 End Class
 
 ''' <summary>
+''' Answers each message box that comes up with the given button, and keeps its title and text.
+''' </summary>
+Public Class MessageBoxAnswerer
+    Implements IDisposable
+
+    Public ReadOnly Titles As New List(Of String)
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly timer As New Timer With {.Interval = 50}
+
+    Public Sub New(ByVal answer As String)
+        AddHandler timer.Tick, Sub() AnswerMessageBoxes(answer)
+        timer.Start()
+    End Sub
+
+    Private Sub AnswerMessageBoxes(ByVal answer As String)
+        For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(open) open.GetType().Name = "MessageBoxForm" AndAlso open.Visible).ToList()
+            Titles.Add(box.Text)
+            Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
+            Dim buttons As List(Of Button) = box.Controls.OfType(Of Button)().ToList()
+            Dim chosen As Button = buttons.FirstOrDefault(Function(button) button.Text.Replace("&", "") = answer)
+            If chosen Is Nothing Then chosen = buttons.First()
+            chosen.PerformClick()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+    End Sub
+End Class
+
+''' <summary>
 ''' A report card opened as the host program opens it: the host starts on the plan's file with the
 ''' add-in, its toolbar button is pressed, and the host is closed, which saves the file. Each message
-''' box is answered with the given button, and its title and text are kept.
+''' box is answered with the given button.
 ''' </summary>
 Public Class Card
     Implements IDisposable
 
     Public Const AddIn As String = "ProjectReportCard.dll"
     Public ReadOnly File As String = Path.GetTempFileName()
-    Public ReadOnly Titles As New List(Of String)
-    Public ReadOnly Texts As New List(Of String)
     Public ReadOnly Form As Form
-    Private ReadOnly answerer As New Timer With {.Interval = 50}
+    Private ReadOnly answerer As MessageBoxAnswerer
+    Public ReadOnly Titles As List(Of String)
+    Public ReadOnly Texts As List(Of String)
 
     Public Sub New(ByVal plan As Plan, Optional ByVal answer As String = "Yes")
         IO.File.WriteAllText(File, plan.Text())
-        AddHandler answerer.Tick, Sub() AnswerMessageBoxes(answer)
-        answerer.Start()
+        answerer = New MessageBoxAnswerer(answer)
+        Titles = answerer.Titles
+        Texts = answerer.Texts
         Dim host As Host = StartHost(File)
         PressButton(host)
         Form = ReportCards().LastOrDefault()
@@ -85,17 +117,6 @@ Public Class Card
     Public Shared Function ReportCards() As List(Of Form)
         Return Application.OpenForms.OfType(Of Form)().Where(Function(open) open.GetType().Name = "ReportCardForm" AndAlso Not open.IsDisposed).ToList()
     End Function
-
-    Private Sub AnswerMessageBoxes(ByVal answer As String)
-        For Each box As Form In Application.OpenForms.OfType(Of Form)().Where(Function(open) open.GetType().Name = "MessageBoxForm" AndAlso open.Visible).ToList()
-            Titles.Add(box.Text)
-            Texts.Add(CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box)))
-            Dim buttons As List(Of Button) = box.Controls.OfType(Of Button)().ToList()
-            Dim chosen As Button = buttons.FirstOrDefault(Function(button) button.Text.Replace("&", "") = answer)
-            If chosen Is Nothing Then chosen = buttons.First()
-            chosen.PerformClick()
-        Next
-    End Sub
 
     Public Function Label(ByVal name As String) As Control
         Return Form.Controls.Find(name, True).Single()

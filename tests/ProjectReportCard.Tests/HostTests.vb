@@ -7,6 +7,7 @@ Public Class HostTests
     Public Sub ItsToolbarButtonOpensReportCardsUntilTheHostCloses()
         Dim file As String = Path.GetTempFileName()
         IO.File.WriteAllText(file, New Plan().Task().Task("Predecessors=1").Text())
+        Dim boxes As New MessageBoxAnswerer("OK")
         Dim host As Host = Card.StartHost(file)
         Dim bar As CommandBar = host.Application.CommandBars("Project Reportcard")
         Assert.True(bar.Visible)
@@ -22,6 +23,8 @@ Public Class HostTests
         host.Window.Close()
         Assert.Throws(Of ArgumentException)(Function() host.Application.CommandBars("Project Reportcard"))
         Assert.NotEqual("", Card.SavedField(file, 0, "Status Date - RC"))
+        Assert.Empty(boxes.Titles)
+        boxes.Dispose()
         cards.ForEach(Sub(open) open.Close())
         IO.File.Delete(file)
     End Sub
