@@ -225,12 +225,6 @@ Namespace Microsoft.Office.Interop.MSProject
             End Get
         End Property
 
-        Public ReadOnly Property Name() As String
-            Get
-                Return Text("Name")
-            End Get
-        End Property
-
         Public ReadOnly Property Start() As Date
             Get
                 Return CDate(Project.DateOrNA(Text("Start")))
