@@ -94,7 +94,8 @@ Namespace Microsoft.Office.Interop.MSProject
             ResourceTable = blocks(1).Trim(CChar(vbLf))
             Dim resources As List(Of String()) = Rows(ResourceTable)
             For Each row As String() In resources.Skip(1)
-                ResourcesByName.Add(row(Array.IndexOf(resources(0), "Name")), New Resource(resources(0), row))
+                Dim resource As New Resource(resources(0), row)
+                ResourcesByName.Add(resource.Name, resource)
             Next
             Dim tasks As List(Of String()) = Rows(blocks(2))
             Columns = tasks(0)
