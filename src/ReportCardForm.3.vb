@@ -97,10 +97,10 @@ Partial Public Class ReportCardForm
         Dim strTempTasklead As String
         Dim strTemp As String
         Dim objTask As MSP.Task
-        Dim iResourceTaskHours As Integer = 0
+        Dim iResourceTaskHours As Double = 0
         Dim tsvResourceTaskHour As MSP.TimeScaleValue
         Dim tsvResourceTaskHours As MSP.TimeScaleValues
-        Dim iTaskHours As Integer = 0
+        Dim iTaskHours As Double = 0
         Dim iZeroResources As Integer = 0
         Dim dblRateRatio As Object
         Dim strNoMeetingTask As String
@@ -114,10 +114,11 @@ Partial Public Class ReportCardForm
         Try
             iTaskCount = 0
 
-            ' This counts every row, including summary, external and subproject rows. Both
-            ' derived counts below start from this total.
+            ' This counts every task row, including summary, external and subproject rows, but
+            ' not blank rows, which the collection yields as Nothing. Both derived counts below
+            ' start from this total.
             For Each objTask In proj.Tasks
-                iTaskCount = iTaskCount + 1
+                If objTask IsNot Nothing Then iTaskCount = iTaskCount + 1
             Next
 
             'Get maximum duration
@@ -138,8 +139,9 @@ Partial Public Class ReportCardForm
             End If
 
             For Each objTask In proj.Tasks
-                ' External and subproject rows get no checks and no details text; they are
-                ' only counted in the ElseIf branches at the bottom.
+                ' Blank rows are skipped. External and subproject rows get no checks and no
+                ' details text; they are only counted in the ElseIf branches at the bottom.
+                If objTask Is Nothing Then Continue For
                 If Not objTask.ExternalTask And objTask.Subproject = "" Then
 
                     ' The per-task flags are declared outside the loop, so they must be reset
@@ -480,13 +482,13 @@ Partial Public Class ReportCardForm
                                 MSP.PjTaskTimescaledData.pjTaskTimescaledWork, MSP.PjTimescaleUnit.pjTimescaleHours)
 
                             ' Each slot is one hour of timescaled work between the project
-                            ' start and the status date. Integer.TryParse sets
-                            ' iResourceTaskHours to 0 when the text is not a whole number, so
-                            ' blank slots add nothing. A slot holding 60 (minutes) adds one
-                            ' hour.
+                            ' start and the status date. Double.TryParse sets
+                            ' iResourceTaskHours to 0 when the text is not a number, so blank
+                            ' slots add nothing. A slot holding 60 (minutes) adds one hour, and
+                            ' one holding 18.75, from a resource at 31.25%, adds 0.3125 hours.
                             For Each tsvResourceTaskHour In tsvResourceTaskHours
                                 Try
-                                    Integer.TryParse(tsvResourceTaskHour.Value.ToString, iResourceTaskHours)
+                                    Double.TryParse(tsvResourceTaskHour.Value.ToString, iResourceTaskHours)
                                     iTaskHours = iTaskHours + (iResourceTaskHours / 60)
                                 Catch
                                 End Try
@@ -931,13 +933,13 @@ Partial Public Class ReportCardForm
             ' When there are no internal links, this and the next five link checks all show
             ' red and earn nothing; this also keeps the ratios from dividing by zero.
             If iLinkCount <> 0 Then
-                ' Below 0.8 the label still shows 1 point, but only the green branch adds to
+                ' Below 0.8 is yellow with no point; only the green branch adds to
                 ' iPointsEarnedL.
                 If iFSLinks / iLinkCount < 0.8 Then
                     lblFSLValue.BackColor = Color.Yellow
                     lblFSLValue.ForeColor = Color.Black
                     lblFSLValue.Text = iFSLinks
-                    lblFSLPoints.Text = 1
+                    lblFSLPoints.Text = 0
                 Else
                     lblFSLValue.BackColor = Color.Green
                     lblFSLValue.ForeColor = Color.White

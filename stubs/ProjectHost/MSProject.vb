@@ -7,7 +7,7 @@
 '      a resource;
 '   3. the task table: a header line naming its columns, then a line a task. A column named like a
 '      Task member sets it; every other column is one of the project's enterprise fields. The task
-'      with ID 0 is the project summary task.
+'      with ID 0 is the project summary task. A line with nothing but its ID is a blank row.
 ' Dates are written yyyy-MM-dd HH:mm, and a date left empty reads "NA". Durations and work are in
 ' minutes, flags are Yes or No, ConstraintType and Type are the enum's number, Predecessors are
 ' written as Project writes them ("2SS+1d,3"), and Resources are names parted by commas.
@@ -129,11 +129,12 @@ Namespace Microsoft.Office.Interop.MSProject
         End Property
 
         ''' <summary>
-        ''' Every task but the project summary task, in ID order.
+        ''' Every task but the project summary task, in ID order, with Nothing for a blank row, as
+        ''' Project yields it.
         ''' </summary>
         Public ReadOnly Property Tasks() As List(Of Task)
             Get
-                Return AllTasks.Where(Function(task) task.ID <> 0).OrderBy(Function(task) task.ID).ToList()
+                Return AllTasks.Where(Function(task) task.ID <> 0).OrderBy(Function(task) task.ID).Select(Function(task) If(task.Cells.Count(Function(cell) cell <> "") = 1, Nothing, task)).ToList()
             End Get
         End Property
 
@@ -405,19 +406,21 @@ Namespace Microsoft.Office.Interop.MSProject
         ''' <summary>
         ''' One value an hour from startDate to endDate: the minutes of the task's planned work in
         ''' that hour, or "" where it plans none. The work follows Project's standard calendar
-        ''' (Monday to Friday, 8 to 12 and 13 to 17) with one full-time resource: 60 minutes in each
-        ''' working hour from the task's Start until its Work is used.
+        ''' (Monday to Friday, 8 to 12 and 13 to 17), spread evenly over the task's Duration: Work
+        ''' / Duration × 60 minutes in each working hour from the task's Start until its Work is
+        ''' used, e.g. 30 for a resource at 50%.
         ''' </summary>
         Public Function TimeScaleData(ByVal startDate As Object, ByVal endDate As Object, ByVal type As PjTaskTimescaledData, ByVal timescaleUnit As PjTimescaleUnit) As TimeScaleValues
             Dim values As New TimeScaleValues
             Dim firstHour As Date = HourOf(CDate(startDate))
             Dim workStart As Date = HourOf(Start)
             Dim workLeft As Double = Work
+            Dim perHour As Double = If(Duration > 0, Work / Duration * 60, 60)
             Dim hour As Date = If(firstHour < workStart, firstHour, workStart)
             Do While hour < CDate(endDate)
                 Dim minutes As Object = ""
                 If hour >= workStart AndAlso workLeft > 0 AndAlso IsWorkingHour(hour) Then
-                    minutes = Math.Min(60, workLeft)
+                    minutes = Math.Min(perHour, workLeft)
                     workLeft = workLeft - minutes
                 End If
                 If hour >= firstHour Then values.Add(New TimeScaleValue(minutes))

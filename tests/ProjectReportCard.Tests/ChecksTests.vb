@@ -7,7 +7,7 @@ Public Class ChecksTests
     <Fact>
     Public Sub ShowsTheTaskCountsOfTheFile()
         Dim plan As New Plan()
-        plan.Task("Summary=Yes").Task("Milestone=Yes", "Duration=0").Task().Task("ExternalTask=Yes").Task("Subproject=sub.tsv")
+        plan.Task("Summary=Yes").Task("Milestone=Yes", "Duration=0").Task().BlankRow().Task("ExternalTask=Yes").Task("Subproject=sub.tsv")
         Using card As New Card(plan)
             card.Shows("lblTaskCount", "5")
             card.Shows("lblSummaryCount", "1")
@@ -236,12 +236,15 @@ Public Class ChecksTests
         plan.Task("ActualStart=2026-11-09 08:00", "PercentComplete=50")
         plan.Task("ActualStart=2026-11-09 08:00", "ActualFinish=2026-11-09 17:00", "PercentComplete=100")
         plan.Task("Milestone=Yes", "Duration=0", "Start=2026-11-10 17:00", "Finish=2026-11-10 17:00", "BaselineStart=2026-11-09 17:00", "BaselineFinish=2026-11-09 17:00")
+        ' Work at 31.25%: 18.75 minutes an hour, 5 hours by the status date, against 2 done.
+        plan.Task("Start=2026-11-02 08:00", "Finish=2026-11-05 17:00", "Duration=1920", "BaselineStart=2026-11-02 08:00", "BaselineFinish=2026-11-05 17:00",
+                  "BaselineDuration=1920", "ActualStart=2026-11-02 08:00", "Work=600", "ActualWork=120")
         Using card As New Card(plan)
             card.Shows("lblPDVValue", "1", Color.Yellow)
             card.Shows("lblPDVPoints", "1")
             card.Shows("lblPFVValue", "1", Color.Yellow)
             card.Shows("lblPFVPoints", "1")
-            card.Shows("lblIWValue", "2", Color.Red)
+            card.Shows("lblIWValue", "3", Color.Red)
             card.Shows("lblIWPoints", "F")
             card.Shows("lblSHSValue", "1", Color.Red)
             card.Shows("lblSHFValue", "1", Color.Red)
@@ -255,6 +258,7 @@ Public Class ChecksTests
             Assert.Contains("Should have Started; Should Have Finished; ", card.Details(3))
             Assert.Contains("Future Actual Start; Future Actual Finish; ", card.Details(5))
             Assert.Contains("Missed Milestone; ", card.Details(6))
+            Assert.Contains("Incomplete Work; ", card.Details(7))
         End Using
     End Sub
 

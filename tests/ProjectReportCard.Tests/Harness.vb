@@ -27,6 +27,14 @@ Public Class Plan
         Return Me
     End Function
 
+    ''' <summary>
+    ''' A blank row: an ID and nothing else.
+    ''' </summary>
+    Public Function BlankRow() As Plan
+        tasks.Add({"ID=" & (tasks.Count + 1)})
+        Return Me
+    End Function
+
     Public Function Text() As String
         Dim columns As String() = Members.Concat(Fields).ToArray()
         Dim lines As New List(Of String) From {String.Join(vbTab, columns)}
@@ -144,7 +152,7 @@ Public Class Card
     Public Shared Function SavedField(ByVal file As String, ByVal taskID As Integer, ByVal name As String) As String
         Dim saved As New MSProject.Application()
         saved.FileOpen(file)
-        Dim task As MSProject.Task = saved.ActiveProject.Tasks.Concat({saved.ActiveProject.ProjectSummaryTask}).Single(Function(t) t.ID = taskID)
+        Dim task As MSProject.Task = saved.ActiveProject.Tasks.Concat({saved.ActiveProject.ProjectSummaryTask}).Single(Function(t) t IsNot Nothing AndAlso t.ID = taskID)
         Return task.GetField(saved.FieldNameToFieldConstant(name))
     End Function
 
