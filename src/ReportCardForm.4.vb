@@ -198,7 +198,8 @@ Partial Public Class ReportCardForm
 
     ''' <summary>
     ''' Replaces formImage with a fresh capture of the form as it looks at this moment. Each call
-    ''' creates a new Bitmap and two Graphics objects.
+    ''' disposes the previous Bitmap, creates a new one and two Graphics objects, and disposes the
+    ''' Graphics objects when the copy is done.
     ''' </summary>
     Private Sub GetFormImage()
 
@@ -221,6 +222,7 @@ Partial Public Class ReportCardForm
         formGraphics = Me.CreateGraphics
         ' The bitmap is created from the form's Graphics so it takes the screen's resolution. It
         ' is sized to the whole window with its frame, not just the client area.
+        If formImage IsNot Nothing Then formImage.Dispose()
         formImage = New Bitmap(Me.Size.Width, Me.Size.Height, formGraphics)
 
         ' This gets a graphic context for the bitmap image so we can access
@@ -265,6 +267,8 @@ Partial Public Class ReportCardForm
         ' printing.
         formGraphics.ReleaseHdc(imagehdc)
         imageGraphic.ReleaseHdc(formhdc)
+        formGraphics.Dispose()
+        imageGraphic.Dispose()
 
     End Sub
 
@@ -291,7 +295,7 @@ Partial Public Class ReportCardForm
                vbCrLf & vbCrLf & vbCrLf & _
                "Health Formula:" & vbCrLf & vbCrLf & _
                "If the TTV = 0 [no template selected] then YELLOW" & vbCrLf & _
-               "Else If the MTT < TTV then RED else Green", _
+               "Else If MTT > 0 then RED else GREEN", _
                MsgBoxStyle.OkOnly + MsgBoxStyle.Information, _
                "Missing Template Tasks")
     End Sub
