@@ -74,7 +74,7 @@ Partial Public Class ReportCardForm
     ''' </summary>
     Private proj As MSProject.Project
     ''' <summary>
-    ''' This holds the captured form image that the print handler draws, per the BitBlt note below.
+    ''' This holds the form image that GetFormImage captures with BitBlt and the print handler draws.
     ''' It is Nothing until something assigns it, so printing before a capture has nothing to draw.
     ''' </summary>
     Private formImage As Bitmap
