@@ -7,7 +7,7 @@ Partial Public Class ReportCardForm
 
     ''' <summary>
     ''' Grades the active project in one pass over its tasks. Each check keeps a count, and each
-    ''' task builds a text of "; "-separated reasons in retTW. The counts are then painted onto
+    ''' task builds a text of "; "-separated reasons in strDetails. The counts are then painted onto
     ''' the form and turned into points, SPI/CPI and a total score. Results are written to
     ''' project fields only where the matching b* flag is set. Any exception shows its message
     ''' and skips the remaining steps, but labels and fields already set keep their new values.
@@ -15,7 +15,7 @@ Partial Public Class ReportCardForm
     Private Sub ReportCardCalculate()
 
         Dim iTaskCount As Integer = 0
-        Dim iSummaryForivate As Integer = 0
+        Dim iSummaryCount As Integer = 0
         Dim iDetailCount As Integer = 0
         Dim iMilestoneTaskCount As Integer = 0
         Dim iExternal As Integer = 0
@@ -84,8 +84,8 @@ Partial Public Class ReportCardForm
         Dim dblACWP As Double = 0
         Dim dblSPIValue As Double = 0
         Dim dblCPIValue As Double = 0
-        Dim iLDCount As Integer = 0
-        Dim iShortDurationPoints As Integer = 0
+        Dim iLongDurationWaived As Integer = 0
+        Dim iShortDurationWaived As Integer = 0
         Dim iMeetingTask As Integer = 0
         Dim iMeetingTaskP As Integer = 0
         Dim iKeyValue As Integer = 0
@@ -93,8 +93,8 @@ Partial Public Class ReportCardForm
         Dim dblProgressScore As Double = 0
         Dim iSubProject As Integer = 0
 
-        Dim strTempTasklag As String
         Dim strTempTasklead As String
+        Dim strTempTasklag As String
         Dim strTemp As String
         Dim objTask As MSP.Task
         Dim iResourceTaskHours As Double = 0
@@ -102,12 +102,12 @@ Partial Public Class ReportCardForm
         Dim tsvResourceTaskHours As MSP.TimeScaleValues
         Dim iTaskHours As Double = 0
         Dim iZeroResources As Integer = 0
-        Dim dblRateRatio As Object
-        Dim strNoMeetingTask As String
+        Dim dblLinkRatio As Object
+        Dim strTemplateID As String
         Dim boolHeaderTask As Boolean
         Dim boolPMOWaiver As Boolean
-        Dim retTW As String
-        Dim retPMOField As String
+        Dim strDetails As String
+        Dim strTemplateWBS As String
         Dim boolMeetingTask As Boolean
         Dim dblRate As Double
 
@@ -127,13 +127,13 @@ Partial Public Class ReportCardForm
             ' "x" is not numeric, so when the Template ID field is switched off or not
             ' numeric, iKeyValue becomes 0. A zero key turns the template checks to "---" and
             ' keeps zero-duration and meeting tasks from failing.
-            strNoMeetingTask = "x"
+            strTemplateID = "x"
 
-            If bTemplateID Then strNoMeetingTask = proj.ProjectSummaryTask.GetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Template ID", MSP.PjFieldType.pjTask))
-            If IsNumeric(strNoMeetingTask) Then
+            If bTemplateID Then strTemplateID = proj.ProjectSummaryTask.GetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Template ID", MSP.PjFieldType.pjTask))
+            If IsNumeric(strTemplateID) Then
                 ' A nonzero iKeyValue is the expected number of template tasks, compared later
                 ' with iCheckpointTasks.
-                iKeyValue = Val(strNoMeetingTask)
+                iKeyValue = Val(strTemplateID)
             Else
                 iKeyValue = 0
             End If
@@ -164,24 +164,24 @@ Partial Public Class ReportCardForm
                         End If
                     End If
 
-                    ' retPMOField stays empty when Template WBS is not read, so neither the
+                    ' strTemplateWBS stays empty when Template WBS is not read, so neither the
                     ' altered nor the template-task count can rise.
-                    retPMOField = ""
+                    strTemplateWBS = ""
 
                     If bTWBS Then
-                        retPMOField = objTask.GetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Template WBS", MSP.PjFieldType.pjTask))
+                        strTemplateWBS = objTask.GetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Template WBS", MSP.PjFieldType.pjTask))
                     End If
 
-                    retTW = ""
+                    strDetails = ""
 
                     ' A template task whose WBS no longer matches its recorded template WBS
                     ' counts as altered. Header tasks are exempt.
-                    If objTask.WBS <> retPMOField And retPMOField <> "" And Not boolHeaderTask Then
+                    If objTask.WBS <> strTemplateWBS And strTemplateWBS <> "" And Not boolHeaderTask Then
                         iAlteredTasks = iAlteredTasks + 1
-                        retTW = "Altered Template Task - should be " & retPMOField & "; "
+                        strDetails = "Altered Template Task - should be " & strTemplateWBS & "; "
                     End If
 
-                    If retPMOField <> "" Then
+                    If strTemplateWBS <> "" Then
                         iCheckpointTasks = iCheckpointTasks + 1
                     End If
 
@@ -189,41 +189,41 @@ Partial Public Class ReportCardForm
                     ' has no date value here.
                     If Not IsDate(objTask.BaselineStart) Then
                         iBSDMCount = iBSDMCount + 1
-                        retTW = retTW & "Baseline Start Date Missing; "
+                        strDetails = strDetails & "Baseline Start Date Missing; "
                     End If
 
                     If Not IsDate(objTask.BaselineFinish) Then
                         iBFDMCount = iBFDMCount + 1
-                        retTW = retTW & "Baseline Finish Date Missing; "
+                        strDetails = strDetails & "Baseline Finish Date Missing; "
                     End If
 
                     ' A zero duration is allowed on a template task only with a PMO waiver.
-                    If objTask.Duration = 0 And retPMOField <> "" And Not boolPMOWaiver Then
+                    If objTask.Duration = 0 And strTemplateWBS <> "" And Not boolPMOWaiver Then
                         iZDTCount = iZDTCount + 1
-                        retTW = retTW & "Zero Duration Template Task - PMO Waiver Needed; "
+                        strDetails = strDetails & "Zero Duration Template Task - PMO Waiver Needed; "
                     End If
 
                     ' Any constraint other than ASAP, including ALAP, needs notes of at least
                     ' 32 characters. A 31-character note still flags it.
                     If objTask.ConstraintType <> MSP.PjConstraint.pjASAP And Len(objTask.Notes) < 32 Then
                         iUCCount = iUCCount + 1
-                        retTW = retTW & "Undocumented Constraint; "
+                        strDetails = strDetails & "Undocumented Constraint; "
                     End If
 
                     ' Deadlines use the same 32-character note rule as constraints.
                     If IsDate(objTask.Deadline) And Len(objTask.Notes) < 32 Then
                         iUDCount = iUDCount + 1
-                        strTemp = retTW & "Undocumented Deadline; "
-                        retTW = strTemp
+                        strTemp = strDetails & "Undocumented Deadline; "
+                        strDetails = strTemp
                     End If
 
                     ' Summary tasks get only the link and work-resource checks. They are left
                     ' out of the earned-value sums, so child values are not added twice.
                     If objTask.Summary Then
-                        iSummaryForivate = iSummaryForivate + 1
+                        iSummaryCount = iSummaryCount + 1
                         If (objTask.SuccessorTasks.Count > 0 Or objTask.PredecessorTasks.Count > 0) And objTask.Subproject = "" Then
                             iSummaryWithLinks = iSummaryWithLinks + 1
-                            retTW = retTW & "Links On Summary Task; "
+                            strDetails = strDetails & "Links On Summary Task; "
                         End If
 
                         iTemp = 0
@@ -236,7 +236,7 @@ Partial Public Class ReportCardForm
                         Next
                         If iTemp > 0 Then
                             iSummaryWithResources = iSummaryWithResources + 1
-                            retTW = retTW & "Resources On Summary Task; "
+                            strDetails = strDetails & "Resources On Summary Task; "
                         End If
                     Else
                         iDetailCount = iDetailCount + 1
@@ -251,7 +251,7 @@ Partial Public Class ReportCardForm
                         ' exempt.
                         If objTask.SuccessorTasks.Count < 1 And objTask.PredecessorTasks.Count > 0 And Not boolHeaderTask Then
                             iFinishTasks = iFinishTasks + 1
-                            retTW = retTW & "Finish Task; "
+                            strDetails = strDetails & "Finish Task; "
                         End If
 
                         If objTask.PredecessorTasks.Count > 0 Then
@@ -268,7 +268,7 @@ Partial Public Class ReportCardForm
                                     iSSLinks = iSSLinks + 1
                                     strTempTaskss = Mid(strTempTaskss, InStr(strTempTaskss, "SS") + 2)
                                 Loop
-                                retTW = retTW & "SS Link; "
+                                strDetails = strDetails & "SS Link; "
                             End If
 
                             'FF LINKS
@@ -278,7 +278,7 @@ Partial Public Class ReportCardForm
                                     iFFLinks = iFFLinks + 1
                                     strTempTaskff = Mid(strTempTaskff, InStr(strTempTaskff, "FF") + 2)
                                 Loop
-                                retTW = retTW & "FF Link; "
+                                strDetails = strDetails & "FF Link; "
                             End If
 
                             'SF LINKS
@@ -288,34 +288,34 @@ Partial Public Class ReportCardForm
                                     iSFLinks = iSFLinks + 1
                                     strTempTasksf = Mid(strTempTasksf, InStr(strTempTasksf, "SF") + 2)
                                 Loop
-                                retTW = retTW & "SF Link; "
+                                strDetails = strDetails & "SF Link; "
                             End If
 
                             'NEGATIVE LAG
                             If InStr(objTask.Predecessors, "-") > 0 Then
-                                strTempTasklag = objTask.Predecessors
-                                Do Until InStr(strTempTasklag, "-") = 0
+                                strTempTasklead = objTask.Predecessors
+                                Do Until InStr(strTempTasklead, "-") = 0
                                     iNLeadLinks = iNLeadLinks + 1
-                                    strTempTasklag = Mid(strTempTasklag, InStr(strTempTasklag, "-") + 1)
+                                    strTempTasklead = Mid(strTempTasklead, InStr(strTempTasklead, "-") + 1)
                                 Loop
-                                retTW = retTW & "Negative Lag; "
+                                strDetails = strDetails & "Negative Lag; "
                             End If
 
                             'POSITIVE LAG
                             If InStr(objTask.Predecessors, "+") > 0 Then
-                                strTempTasklead = objTask.Predecessors
-                                Do Until InStr(strTempTasklead, "+") = 0
+                                strTempTasklag = objTask.Predecessors
+                                Do Until InStr(strTempTasklag, "+") = 0
                                     iNLagLinks = iNLagLinks + 1
-                                    strTempTasklead = Mid(strTempTasklead, InStr(strTempTasklead, "+") + 1)
+                                    strTempTasklag = Mid(strTempTasklag, InStr(strTempTasklag, "+") + 1)
                                 Loop
-                                retTW = retTW & "Positive Lag; "
+                                strDetails = strDetails & "Positive Lag; "
                             End If
                         Else
                             ' A start task has successors but no predecessors. Tasks with
                             ' neither go on to the orphan check.
                             If objTask.SuccessorTasks.Count > 0 And Not boolHeaderTask Then
                                 iStartTasks = iStartTasks + 1
-                                retTW = retTW & "Start Task; "
+                                strDetails = strDetails & "Start Task; "
                             End If
                         End If
 
@@ -332,7 +332,7 @@ Partial Public Class ReportCardForm
 
                             If Not boolMeetingTask Then
                                 iOrphanTasks = iOrphanTasks + 1
-                                retTW = retTW & "Orphan Task; "
+                                strDetails = strDetails & "Orphan Task; "
                             Else
                                 iMeetingTask = iMeetingTask + 1
                                 ' A meeting-task waiver is counted only when a template key is
@@ -341,9 +341,9 @@ Partial Public Class ReportCardForm
                                     iMeetingTaskP = iMeetingTaskP + 1
                                 End If
                                 If iKeyValue <> 0 And Not boolPMOWaiver Then
-                                    retTW = retTW & "Meeting Task - PMO Waiver Needed; "
+                                    strDetails = strDetails & "Meeting Task - PMO Waiver Needed; "
                                 Else
-                                    retTW = retTW & "Meeting Task; "
+                                    strDetails = strDetails & "Meeting Task; "
                                 End If
                             End If
 
@@ -358,12 +358,12 @@ Partial Public Class ReportCardForm
                             ' Waived short tasks are tallied separately. The check fails only
                             ' when unwaived ones remain.
                             If boolPMOWaiver Then
-                                iShortDurationPoints = iShortDurationPoints + 1
+                                iShortDurationWaived = iShortDurationWaived + 1
                             End If
                             If Not boolPMOWaiver Then
-                                retTW = retTW & "Short Duration Task - PMO Waiver Needed; "
+                                strDetails = strDetails & "Short Duration Task - PMO Waiver Needed; "
                             Else
-                                retTW = retTW & "Short Duration Task; "
+                                strDetails = strDetails & "Short Duration Task; "
                             End If
                         End If
 
@@ -372,12 +372,12 @@ Partial Public Class ReportCardForm
                                 And objTask.BaselineDuration > dblMaxDuration / 10 And objTask.PercentComplete < 100 Then
                             iLongDuration = iLongDuration + 1
                             If boolPMOWaiver Then
-                                iLDCount = iLDCount + 1
+                                iLongDurationWaived = iLongDurationWaived + 1
                             End If
                             If Not boolPMOWaiver Then
-                                retTW = retTW & "Long Duration Task - PMO Waiver Needed; "
+                                strDetails = strDetails & "Long Duration Task - PMO Waiver Needed; "
                             Else
-                                retTW = retTW & "Long Duration Task; "
+                                strDetails = strDetails & "Long Duration Task; "
                             End If
                         End If
 
@@ -390,7 +390,7 @@ Partial Public Class ReportCardForm
                                 If objTask.PercentComplete = 100 Then
                                     iDurationVarianceC = iDurationVarianceC + 1
                                 End If
-                                retTW = retTW & "Duration Variance; "
+                                strDetails = strDetails & "Duration Variance; "
                             End If
                         End If
 
@@ -400,10 +400,10 @@ Partial Public Class ReportCardForm
                         If objTask.Milestone And IsDate(objTask.BaselineFinish) Then
                             If IsDate(objTask.Finish) And objTask.Finish > objTask.BaselineFinish Then
                                 iMissedMilestones = iMissedMilestones + 1
-                                retTW = retTW & "Missed Milestone; "
+                                strDetails = strDetails & "Missed Milestone; "
                             ElseIf Not IsDate(objTask.Finish) And objTask.BaselineFinish <= ProjectStatusDate Then
                                 iMissedMilestones = iMissedMilestones + 1
-                                retTW = retTW & "Missed Milestone; "
+                                strDetails = strDetails & "Missed Milestone; "
                             End If
                         End If
 
@@ -417,7 +417,7 @@ Partial Public Class ReportCardForm
                                 If objTask.PercentComplete = 100 Then
                                     iFinishVarianceC = iFinishVarianceC + 1
                                 End If
-                                retTW = retTW & "Finish Variance; "
+                                strDetails = strDetails & "Finish Variance; "
                             End If
                         End If
 
@@ -426,14 +426,14 @@ Partial Public Class ReportCardForm
                             ' or before the status date without one is flagged.
                             If Not IsDate(objTask.ActualStart) And objTask.Start <= ProjectStatusDate Then
                                 iStartBeforeStatusDate = iStartBeforeStatusDate + 1
-                                retTW = retTW & "Should have Started; "
+                                strDetails = strDetails & "Should have Started; "
                             End If
                         End If
 
                         If Not objTask.Milestone And IsDate(objTask.BaselineStart) And IsDate(objTask.BaselineFinish) Then
                             If Not IsDate(objTask.ActualFinish) And objTask.Finish <= ProjectStatusDate Then
                                 iFinishBeforeStatusDate = iFinishBeforeStatusDate + 1
-                                retTW = retTW & "Should Have Finished; "
+                                strDetails = strDetails & "Should Have Finished; "
                             End If
                         End If
 
@@ -446,7 +446,7 @@ Partial Public Class ReportCardForm
                                 If objTask.PercentComplete = 100 Then
                                     iStartActualsFinish = iStartActualsFinish + 1
                                 End If
-                                retTW = retTW & "Future Actual Start; "
+                                strDetails = strDetails & "Future Actual Start; "
                             End If
                         End If
 
@@ -456,7 +456,7 @@ Partial Public Class ReportCardForm
                                 If objTask.PercentComplete = 100 Then
                                     iFinishActualFinish = iFinishActualFinish + 1
                                 End If
-                                retTW = retTW & "Future Actual Finish; "
+                                strDetails = strDetails & "Future Actual Finish; "
                             End If
                         End If
 
@@ -469,7 +469,7 @@ Partial Public Class ReportCardForm
                             Next
                             If iTemp < 1 Then
                                 iNoResources = iNoResources + 1
-                                retTW = retTW & "No Assigned Resources; "
+                                strDetails = strDetails & "No Assigned Resources; "
                             End If
                         End If
 
@@ -506,7 +506,7 @@ Partial Public Class ReportCardForm
                             ' Incomplete Work.
                             If (objTask.ActualWork / 60) < iTaskHours Then
                                 iIncompleteWork = iIncompleteWork + 1
-                                retTW = retTW & "Incomplete Work; "
+                                strDetails = strDetails & "Incomplete Work; "
                             End If
                         End If
 
@@ -519,34 +519,34 @@ Partial Public Class ReportCardForm
 
                         Case MSP.PjConstraint.pjALAP
                             iALAPCount = iALAPCount + 1
-                            retTW = retTW & "ALAP Constraint; "
+                            strDetails = strDetails & "ALAP Constraint; "
 
                         Case MSP.PjConstraint.pjASAP
                             iBasicConstraint = iBasicConstraint + 1
 
                         Case MSP.PjConstraint.pjFNET
                             iFNetCount = iFNetCount + 1
-                            retTW = retTW & "FNET Constraint; "
+                            strDetails = strDetails & "FNET Constraint; "
 
                         Case MSP.PjConstraint.pjFNLT
                             iFNLTCount = iFNLTCount + 1
-                            retTW = retTW & "FNLT Constraint; "
+                            strDetails = strDetails & "FNLT Constraint; "
 
                         Case MSP.PjConstraint.pjMFO
                             iMFOCount = iMFOCount + 1
-                            retTW = retTW & "MFO Constraint; "
+                            strDetails = strDetails & "MFO Constraint; "
 
                         Case MSP.PjConstraint.pjMSO
                             iMSOCount = iMSOCount + 1
-                            retTW = retTW & "MSO Constraint; "
+                            strDetails = strDetails & "MSO Constraint; "
 
                         Case MSP.PjConstraint.pjSNET
                             iSNetCount = iSNetCount + 1
-                            retTW = retTW & "SNET Constraint; "
+                            strDetails = strDetails & "SNET Constraint; "
 
                         Case MSP.PjConstraint.pjSNLT
                             iSNLTCount = iSNLTCount + 1
-                            retTW = retTW & "SNLT Constraint; "
+                            strDetails = strDetails & "SNLT Constraint; "
 
                     End Select
 
@@ -586,7 +586,7 @@ Partial Public Class ReportCardForm
                             ' A rate text such as "$0.00/h" parses to 0 and is flagged.
                             If dblRate <= 0 Then
                                 iZeroResources = iZeroResources + 1
-                                retTW = retTW & "Zero Cost Resource Assigned; "
+                                strDetails = strDetails & "Zero Cost Resource Assigned; "
                             End If
 
                         End If
@@ -596,7 +596,7 @@ Partial Public Class ReportCardForm
                     If bDetails Then
                         ' The details field is overwritten on every run. It is set to an empty
                         ' string when the task raised no flags.
-                        objTask.SetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Reportcard Details", MSP.PjFieldType.pjTask), retTW)
+                        objTask.SetField(Globals.ThisAddIn.Application.FieldNameToFieldConstant("Reportcard Details", MSP.PjFieldType.pjTask), strDetails)
                     End If
                 ElseIf objTask.ExternalTask Then
                     iExternal = iExternal + 1
@@ -607,7 +607,7 @@ Partial Public Class ReportCardForm
 
             ' The linkable task count still includes milestones, external tasks and subproject
             ' rows. Only summary and meeting tasks are removed.
-            iLinkTaskCount = iTaskCount - iSummaryForivate - iMeetingTask
+            iLinkTaskCount = iTaskCount - iSummaryCount - iMeetingTask
 
             lblSubProjects.Text = iSubProject.ToString
 
@@ -725,11 +725,11 @@ Partial Public Class ReportCardForm
             ' This fails only when unwaived short tasks remain. The label shows the unwaived
             ' count when some tasks are waived and the total otherwise. All waived gives a
             ' yellow pass.
-            If iShortDuration - iShortDurationPoints > 0 Then
-                If iShortDurationPoints > 0 Then
+            If iShortDuration - iShortDurationWaived > 0 Then
+                If iShortDurationWaived > 0 Then
                     lblSDValue.BackColor = Color.Red
                     lblSDValue.ForeColor = Color.White
-                    lblSDValue.Text = iShortDuration - iShortDurationPoints
+                    lblSDValue.Text = iShortDuration - iShortDurationWaived
                     lblSDPF.ForeColor = Color.Red
                     lblSDPF.Text = "F"
                     boolPass = False
@@ -757,11 +757,11 @@ Partial Public Class ReportCardForm
                 End If
             End If
 
-            If iLongDuration - iLDCount > 0 Then
-                If iLDCount > 0 Then
+            If iLongDuration - iLongDurationWaived > 0 Then
+                If iLongDurationWaived > 0 Then
                     lblLDValue.BackColor = Color.Red
                     lblLDValue.ForeColor = Color.White
-                    lblLDValue.Text = iLongDuration - iLDCount
+                    lblLDValue.Text = iLongDuration - iLongDurationWaived
                     lblLDPF.ForeColor = Color.Red
                     lblLDPF.Text = "F"
                     boolPass = False
@@ -1191,33 +1191,33 @@ Partial Public Class ReportCardForm
                 ' Internal predecessor links per linkable task. Below 1 is red with no point,
                 ' 1 up to 1.2 is yellow with a point, and 1.2 or more is green. Example: 60
                 ' links over 50 tasks gives 1.2, which is green.
-                dblRateRatio = iLinkCount / iLinkTaskCount
+                dblLinkRatio = iLinkCount / iLinkTaskCount
             Else
-                dblRateRatio = 0
+                dblLinkRatio = 0
             End If
 
-            If dblRateRatio < 1 Then
+            If dblLinkRatio < 1 Then
                 lblRLTValue.BackColor = Color.Red
                 lblRLTValue.ForeColor = Color.White
                 ' "###.#" requires no digits, so 0.5 shows as ".5". Zero is therefore written
                 ' out as "0" explicitly.
-                lblRLTValue.Text = Format(dblRateRatio, "###.#")
-                If dblRateRatio = 0 Then
+                lblRLTValue.Text = Format(dblLinkRatio, "###.#")
+                If dblLinkRatio = 0 Then
                     lblRLTValue.Text = "0"
                 End If
 
                 lblRLTPoints.Text = 0
-            ElseIf dblRateRatio < 1.2 Then
+            ElseIf dblLinkRatio < 1.2 Then
                 lblRLTValue.BackColor = Color.Yellow
                 lblRLTValue.ForeColor = Color.Black
-                lblRLTValue.Text = Format(dblRateRatio, "###.#")
+                lblRLTValue.Text = Format(dblLinkRatio, "###.#")
                 chkRLT.Checked = True
                 lblRLTPoints.Text = 1
                 iPointsEarnedL = iPointsEarnedL + 1
             Else
                 lblRLTValue.BackColor = Color.Green
                 lblRLTValue.ForeColor = Color.White
-                lblRLTValue.Text = Format(dblRateRatio, "###.#")
+                lblRLTValue.Text = Format(dblLinkRatio, "###.#")
                 chkRLT.Checked = True
                 lblRLTPoints.Text = 1
                 iPointsEarnedL = iPointsEarnedL + 1
@@ -1406,10 +1406,10 @@ Partial Public Class ReportCardForm
             End If
 
             'Summary Count
-            iDetailCount = iTaskCount - iSummaryForivate - iMilestoneTaskCount - iExternal - iSubProject
+            iDetailCount = iTaskCount - iSummaryCount - iMilestoneTaskCount - iExternal - iSubProject
 
             lblTaskCount.Text = iTaskCount
-            lblSummaryCount.Text = iSummaryForivate
+            lblSummaryCount.Text = iSummaryCount
             lblDetailCount.Text = iDetailCount
             lblMilestoneCount.Text = iMilestoneTaskCount
             lblTemplateCount.Text = iCheckpointTasks

@@ -212,7 +212,7 @@ Partial Public Class ReportCardForm
         Dim Delta_X As Integer
         Dim Delta_Y As Integer
 
-        Dim imagehdc As IntPtr, formhdc As IntPtr   ' handles for device content
+        Dim formhdc As IntPtr, imagehdc As IntPtr   ' handles for device content
         ' so GDI commands can access it
         Dim imageGraphic As Graphics            ' graphics object for image
         Dim formGraphics As Graphics            ' graphics object of form
@@ -229,12 +229,12 @@ Partial Public Class ReportCardForm
         ' its resources
         imageGraphic = Graphics.FromImage(formImage)
         ' Then get handles for the form and image
-        imagehdc = formGraphics.GetHdc
-        ' imagehdc holds the form's device context and formhdc holds the bitmap's, so the BitBlt
-        ' below reads from imagehdc and writes into formhdc. Keep that pairing when editing.
+        formhdc = formGraphics.GetHdc
+        ' formhdc holds the form's device context and imagehdc holds the bitmap's, so the BitBlt
+        ' below reads from formhdc and writes into imagehdc. Keep that pairing when editing.
         ' Swapping the two arguments would copy the blank bitmap onto the window instead of the
         ' window into the bitmap.
-        formhdc = imageGraphic.GetHdc
+        imagehdc = imageGraphic.GetHdc
 
         ' This calculates the size of the frame around the form so we can
         ' remove it from the printed image
@@ -253,20 +253,20 @@ Partial Public Class ReportCardForm
         ' The source origin moves xCorr left and yCorr up from the client origin, and the copy
         ' spans the full window size. In the example above that is 816 by 639 starting at -8, -31.
         ' &HCC0020 is the GDI SRCCOPY raster operation, a straight pixel copy.
-        BitBlt(formhdc, _
+        BitBlt(imagehdc, _
                           0, _
                           0, _
                           Me.ClientRectangle.Width + Delta_X, _
                           Me.ClientRectangle.Height + Delta_Y, _
-                          imagehdc, _
+                          formhdc, _
                           0 - xCorr, _
                           0 - yCorr, _
                          &HCC0020)
         ' Each handle goes back to the Graphics it came from. While a handle is held, that
         ' Graphics cannot be drawn on, so both must be released before formImage is drawn for
         ' printing.
-        formGraphics.ReleaseHdc(imagehdc)
-        imageGraphic.ReleaseHdc(formhdc)
+        formGraphics.ReleaseHdc(formhdc)
+        imageGraphic.ReleaseHdc(imagehdc)
         formGraphics.Dispose()
         imageGraphic.Dispose()
 

@@ -39,7 +39,7 @@ Partial Public Class ReportCardForm
     ''' The Handles clause ties this handler to lblPFV, not the method name, so renaming the method
     ''' leaves the clicked label unchanged.
     ''' </summary>
-    Private Sub lblNFV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPFV.Click
+    Private Sub lblPFV_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblPFV.Click
         MsgBox("The Finish Variance is the difference between the baseline finish and the current finish dates.  This is an indicator of tasks that are not on plan.  Positive values mean that tasks have slipped.  Large numbers of positive values can mean trouble.  Moderate numbers of positive values can mean that all the tasks associated with a single deliverable have slipped.  Use the Finish Variance information with the total slack information to determine if the project is in trouble or if the available total slack will take care of the problem." + vbCrLf + vbCrLf + "The Positive Finish Variance Value (PFVV) is a count of baselined tasks which have a finish variance greater than zero." + vbCrLf + vbCrLf + "Health Formula:" + vbCrLf + vbCrLf + "If PFVV > 0 and tasks are complete then YELLOW" & vbCrLf & "Else If PFVV > 0 And tasks Not complete then RED Else GREEN", MsgBoxStyle.Information, "Finish Variance")
 
     End Sub
