@@ -95,7 +95,6 @@ Partial Public Class ReportCardForm
 
         Dim strTempTasklead As String
         Dim strTempTasklag As String
-        Dim strTemp As String
         Dim objTask As MSP.Task
         Dim iResourceTaskHours As Double = 0
         Dim tsvResourceTaskHour As MSP.TimeScaleValue
@@ -213,8 +212,7 @@ Partial Public Class ReportCardForm
                     ' Deadlines use the same 32-character note rule as constraints.
                     If IsDate(objTask.Deadline) And Len(objTask.Notes) < 32 Then
                         iUDCount = iUDCount + 1
-                        strTemp = strDetails & "Undocumented Deadline; "
-                        strDetails = strTemp
+                        strDetails = strDetails & "Undocumented Deadline; "
                     End If
 
                     ' Summary tasks get only the link and work-resource checks. They are left
@@ -515,7 +513,7 @@ Partial Public Class ReportCardForm
                     ' The constraint tally covers summary tasks too. Only the MSO, MFO, SNLT
                     ' and FNLT counts affect points. ALAP, FNET and SNET only add text to the
                     ' details.
-                    Select Case CInt(objTask.ConstraintType)
+                    Select Case objTask.ConstraintType
 
                         Case MSP.PjConstraint.pjALAP
                             iALAPCount = iALAPCount + 1
@@ -614,7 +612,6 @@ Partial Public Class ReportCardForm
             ' Missing template tasks are the expected count minus the found count. Example: a
             ' key of 20 with 17 found shows 3 and fails. Finding more than expected passes.
             If iKeyValue = 0 Then
-                lblMTTValue.BackColor = Color.Yellow
                 lblMTTValue.BackColor = Color.Yellow
                 lblMTTValue.ForeColor = Color.Black
                 lblMTTValue.Text = "---"
@@ -1325,7 +1322,6 @@ Partial Public Class ReportCardForm
                 lblFASValue.BackColor = Color.Red
                 lblFASValue.ForeColor = Color.White
                 lblFASValue.Text = iStartActualsStart
-                lblFASPoints.Text = 0
                 lblFASPoints.Text = "F"
                 lblFASPoints.ForeColor = Color.Red
             Else
@@ -1348,7 +1344,6 @@ Partial Public Class ReportCardForm
                 lblFAFValue.BackColor = Color.Red
                 lblFAFValue.ForeColor = Color.White
                 lblFAFValue.Text = iFinishActualStart
-                lblFAFPoints.Text = 0
                 lblFAFPoints.Text = "F"
                 lblFAFPoints.ForeColor = Color.Red
             Else
@@ -1418,12 +1413,12 @@ Partial Public Class ReportCardForm
             ' 21 is the number of point checks: 13 planning checks (six link checks, four
             ' constraint checks, start tasks, finish tasks and the link ratio) plus 8 progress
             ' checks.
-            lblPointsAvailable.Text = (18 + 3)
+            lblPointsAvailable.Text = 21
             lblPointsEarned.Text = iPointsEarnedP + iPointsEarnedL
 
             'Calculate Score
-            dblPlanningScore = (iPointsEarnedL / (6 + 7)) * 0.2
-            dblProgressScore = (iPointsEarnedP / (2 + 6)) * 0.6
+            dblPlanningScore = (iPointsEarnedL / 13) * 0.2
+            dblProgressScore = (iPointsEarnedP / 8) * 0.6
 
             dblFinalScore = 0.2 + dblPlanningScore + dblProgressScore
 
